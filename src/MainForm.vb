@@ -117,6 +117,7 @@ Public Class MainForm
         PictureBoxGraph.Image = CanvasBitmap
         ' Return allocated resources back to Windows.
         Canvas.Dispose()
+        darkSolidBrush.Dispose()
     End Sub
 
     Private Sub ChooseSimulation()
@@ -272,6 +273,7 @@ Public Class MainForm
                 'throw the particle off
                 UpdateDataDisplay()
                 MsgBox("The particle left the surface of the ramp. It was travelling too fast." & vbCr & vbCr & "The simulation will now stop.", vbInformation, "Simulation stopped")
+                Canvas.Dispose()
                 StopSimulation()
                 Exit Sub
                 '*** NOTE to make this more accurate you would need to add the thickness of a ball here ***
@@ -283,6 +285,7 @@ Public Class MainForm
                 ' finalX moving right. The step is not applied, so X stays at the last point
                 ' drawn.
                 UpdateDataDisplay()
+                Canvas.Dispose()
                 StopSimulation()
                 Exit Sub
             End If
