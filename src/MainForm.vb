@@ -94,7 +94,7 @@ Public Class MainForm
 
         ' 6000 segments. Each fills the strip under the segment down to the axis row, and the left
         ' point is carried forward to the next segment.
-        For curveX = 0.001 To 6.0 Step 0.001
+        For curveX = 0.001 To finalX Step 0.001
             SecondPoint.X = CInt(Xmargin + curveX * ScreenScaleFactor)
             SecondPoint.Y = CInt(ScreenHeight - (CalculateY(curveX) * ScreenScaleFactor))
             Canvas.DrawLine(Pens.DarkGray, FirstPoint, SecondPoint)
@@ -592,8 +592,7 @@ Public Class MainForm
 
             Case 11 : CalculateYdoubleprime = CurveSteepness * ((Math.Sign(X - 2) * 2) / (9 * (Math.Abs(X - 2) ^ (5 / 3))))
 
-            ' -2.1125 is -(13/40) × (13/2).
-            Case 12 : CalculateYdoubleprime = CurveSteepness * (-2.1125000000000003 * Math.Cos((13 / 2) * X + 1 / 4))
+            Case 12 : CalculateYdoubleprime = CurveSteepness * (-(13 / 40) * (13 / 2) * Math.Cos((13 / 2) * X + 1 / 4))
 
             Case Else : CalculateYdoubleprime = 0.0
                 Err.Raise(513)
