@@ -358,19 +358,18 @@ Public Class MainForm
 
     'use Trapezium rule to estimate the work done against friction.
     Private Function CalculateDeltaWork() As Double
-        Dim Xdotdot As Double
-        Dim nextXdotdot As Double
+        Dim frictionPower As Double
+        Dim nextFrictionPower As Double
 
-        ' Not an acceleration. For friction coefficient 1 this is the power lost per unit mass, (g
-        ' + f''·Xdot²)·Xdot: the normal force per mass times the arc-length rate sqrt(1 +
-        ' f'²)·Xdot.
-        Xdotdot = CalculateYdoubleprime(X) * ((Xdot) ^ 3) + g * Xdot
-        nextXdotdot = CalculateYdoubleprime(X) * ((nextXdot) ^ 3) + g * nextXdot
+        ' For friction coefficient 1 this is the power lost per unit mass, (g + f''·Xdot²)·Xdot:
+        ' the normal force per mass times the arc-length rate sqrt(1 + f'²)·Xdot.
+        frictionPower = CalculateYdoubleprime(X) * ((Xdot) ^ 3) + g * Xdot
+        nextFrictionPower = CalculateYdoubleprime(X) * ((nextXdot) ^ 3) + g * nextXdot
 
         ' Trapezium rule over one step. Abs keeps every increment non-negative, so Work never
         ' decreases. Example (curve 1, Xdot = 1 at both ends, μ = 0.1, dt = 1e-5): 0.1 × 0.5 ×
         ' 19.62 × 1e-5 = 9.81e-6 J.
-        CalculateDeltaWork = mass * friction * 0.5 * (Math.Abs(Xdotdot + nextXdotdot)) * dt
+        CalculateDeltaWork = mass * friction * 0.5 * (Math.Abs(frictionPower + nextFrictionPower)) * dt
     End Function
 
     Private Sub ButtonStop_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ButtonStop.Click
@@ -379,9 +378,9 @@ Public Class MainForm
     End Sub
 
     Private Sub StopSimulation()
-        Dim LoosePointFromTop As Point
-        Dim LooseEquivalentPointFromLeft As Point
-        Dim LooseEquivalentPointFromTop As Point
+        Dim GroundPoint As Point
+        Dim EquivalentStartPoint As Point
+        Dim EquivalentEndPoint As Point
         Dim equivalentFrictionWork As Double
 
         TimerClock.Stop()
@@ -396,22 +395,22 @@ Public Class MainForm
         UpDowndt.Enabled = True
 
         'Draw equivalent straight line ramp needed for same frictional force - just for pedagogical purposes 
-        LooseEquivalentPointFromLeft.X = CInt(Xmargin + (initialX * ScreenScaleFactor))
-        LooseEquivalentPointFromLeft.Y = CInt(ScreenHeight - (CalculateY(initialX) * ScreenScaleFactor))
-        LooseEquivalentPointFromTop.X = CInt(Xmargin + (X * ScreenScaleFactor))
-        LooseEquivalentPointFromTop.Y = CInt(ScreenHeight - (CalculateY(X) * ScreenScaleFactor))
-        Canvas.DrawLine(Pens.SaddleBrown, LooseEquivalentPointFromLeft, LooseEquivalentPointFromTop)
+        EquivalentStartPoint.X = CInt(Xmargin + (initialX * ScreenScaleFactor))
+        EquivalentStartPoint.Y = CInt(ScreenHeight - (CalculateY(initialX) * ScreenScaleFactor))
+        EquivalentEndPoint.X = CInt(Xmargin + (X * ScreenScaleFactor))
+        EquivalentEndPoint.Y = CInt(ScreenHeight - (CalculateY(X) * ScreenScaleFactor))
+        Canvas.DrawLine(Pens.SaddleBrown, EquivalentStartPoint, EquivalentEndPoint)
 
         ' Skipped when the start is at pixel column 0, where DrawAxes draws the Y axis.
-        If LooseEquivalentPointFromLeft.X > 0 Then
-            LoosePointFromTop.X = LooseEquivalentPointFromLeft.X
-            LoosePointFromTop.Y = ScreenHeight
-            Canvas.DrawLine(Pens.SaddleBrown, LooseEquivalentPointFromLeft, LoosePointFromTop)
+        If EquivalentStartPoint.X > 0 Then
+            GroundPoint.X = EquivalentStartPoint.X
+            GroundPoint.Y = ScreenHeight
+            Canvas.DrawLine(Pens.SaddleBrown, EquivalentStartPoint, GroundPoint)
         End If
 
-        LoosePointFromTop.X = LooseEquivalentPointFromTop.X
-        LoosePointFromTop.Y = ScreenHeight
-        Canvas.DrawLine(Pens.SaddleBrown, LooseEquivalentPointFromTop, LoosePointFromTop)
+        GroundPoint.X = EquivalentEndPoint.X
+        GroundPoint.Y = ScreenHeight
+        Canvas.DrawLine(Pens.SaddleBrown, EquivalentEndPoint, GroundPoint)
 
         'Calculate the work on the equivalent ramp and update its label
         equivalentFrictionWork = g * friction * Math.Abs((X - initialX))

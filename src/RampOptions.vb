@@ -65,7 +65,7 @@ Public Class RampOptions
         ' Inverse of the mapping in Option_CheckedChanged: ramp 1 gives index 11, OptionLinear. A
         ' number outside 1 to 12 makes Controls.Item throw.
         ControlIndex = 12 - RampNumber
-        Dim ControlName As RadioButton = CType(Me.GroupBoxRampShape.Controls.Item(ControlIndex), RadioButton)
-        ControlName.Checked = True
+        Dim RampButton As RadioButton = CType(Me.GroupBoxRampShape.Controls.Item(ControlIndex), RadioButton)
+        RampButton.Checked = True
     End Sub
 End Class
