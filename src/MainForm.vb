@@ -218,7 +218,7 @@ Public Class MainForm
         End If
 
         'test to see if the particle does not leave the surface of the ramp at this first step 
-        If (CalculateNextXdot(X, Xdot, dt, g) <> CalculateNextXdot(X, Xdot, dt, g) + 0) Then
+        If Double.IsNaN(CalculateNextXdot(X, Xdot, dt, g)) Then
             UpdateDataDisplay()
             MsgBox("The particle is not technically on the surface of the ramp as the ramp is vertical at this point." & vbCr & vbCr & "The simulation will now stop.", vbInformation, "Simulation stopped")
             StopSimulation()
